@@ -1,0 +1,320 @@
+Imports System.Data.Common
+Imports Fennoren.Web.Help.Helper
+Imports System.Text
+
+''' <summary>
+''' Fills the RPO4SybeRel purchase order report from the store, the supplier and the order header
+''' and detail data. The Print_ fields are set through the IPOPrint properties before CreatePrint is
+''' called.
+''' </summary>
+Public Class SybeRel
+
+    Implements Fennoren.Shopaid.Interfaces.IPOPrint
+
+    Dim Print_StoreCode As Integer
+    Dim Print_TerminalNumber As Integer
+    Dim Print_TransactionDate As Date
+    Dim Print_TransactionNumber As Integer
+    Dim Print_TransactionSeries As String
+    Dim Print_Type As String
+    Dim Print_FilePath As String
+    Dim Print_Mode As String
+    Dim Print_IsPending As Boolean
+
+    Dim Print_ImagePath As String
+    Dim Con As System.Data.Common.DbConnection
+    Dim Cmd As DbCommand
+    Dim ParentFolderName As String
+    Dim ParamTable As Hashtable
+    Dim Result As Object
+    ''' <summary>
+    ''' Shared by all instances, and every CreatePrint call overwrites it.
+    ''' </summary>
+    Public Shared Precision As String
+
+    ''' <summary>
+    ''' Returns either the filled report or a plain string: a no-records message, or an HTML error
+    ''' text. The caller has to check which type it got.
+    ''' </summary>
+    Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IPOPrint.CreatePrint
+        Dim TableList As String = ""
+        Dim ClientName As String = ""
+        Dim Amount As Double = 0.0
+        Dim calVal As String
+        Dim Ds As DataSet
+        Dim Ds1 As DataSet
+        Dim ValueTableForPOHeader As Hashtable
+        Dim PoText As String
+        Dim XtraRptPurchaeOrderCopy As RPO4SybeRel
+        Dim PONumberAdjusted As String
+        Dim PrintHeading As String
+        Dim PODate() As String
+        Dim strFilePath As String
+        Dim oStreamReadeStreamReader As System.IO.StreamReader
+        Dim i As Object
+
+        Dim objCity As Fennoren.Shopaid.Data4Sql.City
+
+        Dim objStore As Fennoren.Shopaid.Data4Sql.Store
+        Dim objSupplier As Fennoren.Shopaid.Data4Sql.Supplier
+        Dim sbSupplierAddress As New Text.StringBuilder
+        Try
+
+            Con = GetConnection()
+            If Con.State <> ConnectionState.Open Then
+                Con.Open()
+            End If
+
+            XtraRptPurchaeOrderCopy = New RPO4SybeRel
+            ValueTableForPOHeader = New Hashtable
+            ' Format gives "yyyy-MM-dd" text, which converts back to a Date. So the field keeps
+            ' only the date, at midnight, and both helper lookups below use that date.
+            Print_TransactionDate = Format(Print_TransactionDate, "yyyy-MM-dd")
+            Precision = Fennoren.Web.Help.Helper.GetPrecision4XtraReports(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
+            ValueTableForPOHeader.Add("PODate", Print_TransactionDate)
+            ValueTableForPOHeader.Add("PONumber", Print_TransactionNumber)
+            ValueTableForPOHeader.Add("SCode", Print_StoreCode)
+            ' Convert.ToInt32 turns True into 1 and False into 0.
+            ValueTableForPOHeader.Add("Status", Convert.ToInt32(Print_IsPending))
+            ValueTableForPOHeader.Add("POSeries", Print_TransactionSeries)
+
+            'Format PoNumberAdjusted
+            PONumberAdjusted = Print_TransactionSeries & Print_TransactionNumber
+            PrintHeading = Fennoren.Web.Util4POPrint.POPrintHelper.GetPOCopyHeader4Print(Con, ValueTableForPOHeader, Precision)
+
+            PoText = Fennoren.Web.Util4POPrint.POPrintHelper.GetPOCopyDetail4Print(Con, ValueTableForPOHeader, Precision)
+            ' The header helper signals no match with this exact text. Any other text is parsed as
+            ' XML, so a mismatch lands in the Catch block.
+            If PrintHeading <> "No Record Found" Then
+                Dim TextReader As New System.IO.StringReader(PrintHeading)
+                Ds1 = New DataSet
+                Ds1.ReadXml(TextReader)
+
+
+                Dim testreader As New System.IO.StringReader(PoText)
+                Ds = New DataSet
+                Ds.ReadXml(testreader)
+                ' The detail table is renamed to "Products" because the DataMember and every
+                ' binding below use that name. Renaming one means renaming all of them.
+                Ds.Tables(0).TableName = "Products"
+
+
+                objStore = New Fennoren.Shopaid.Data4Sql.Store("StoreCode=" & Print_StoreCode, Con)
+                ' When the store has no brand name, the client name from setup is used instead. It
+                ' is used again for the setup-name label.
+                If objStore.StoreBrandName <> String.Empty Then
+                    ClientName = objStore.StoreBrandName
+                Else : ClientName = Fennoren.Shopaid.Data4Sql.Setup.GetClientName(Con)
+                End If
+                XtraRptPurchaeOrderCopy.HrStoreName.Text = ClientName
+                If objStore.Address1 <> "" Then XtraRptPurchaeOrderCopy.cellAdd1.Text = objStore.Address1 & "," & vbCrLf
+                If objStore.Address2 <> "" Then XtraRptPurchaeOrderCopy.cellAdd2.Text = objStore.Address2 & "," & vbCrLf
+                If objStore.Address3 <> "" Then XtraRptPurchaeOrderCopy.cellAdd3.Text = objStore.Address3
+                ' The pincode is added to cellAdd3 even when Address3 is blank. Address3 "Sector
+                ' 5" with pincode "560001" gives "Sector 5-560001.".
+                If objStore.Pincode <> String.Empty Then XtraRptPurchaeOrderCopy.cellAdd3.Text = XtraRptPurchaeOrderCopy.cellAdd3.Text & "-" & objStore.Pincode & "." & vbCrLf
+                ' A landline is shown in preference to a mobile. With neither, the cell keeps its
+                ' designed text.
+                If objStore.LandLine <> "" Then
+                    XtraRptPurchaeOrderCopy.cellPhone.Text = "Phone No : " & objStore.LandLine & vbCrLf
+                ElseIf objStore.Mobile <> "" Then
+                    XtraRptPurchaeOrderCopy.cellPhone.Text = "Phone No : " & objStore.Mobile & vbCrLf
+                End If
+                If objStore.TINNumber <> "" Then XtraRptPurchaeOrderCopy.cellTin.Text = "VAT TIN : " & objStore.TINNumber & " "
+                ' A TransactionValidity of 1 changes only the title. The line items and totals
+                ' still print.
+                If Ds1.Tables(0).Rows(0)("TransactionValidity") = 1 Then
+                    XtraRptPurchaeOrderCopy.cellTitle.Text = "PURCHASE ORDER CANCELLED"
+                Else
+                    XtraRptPurchaeOrderCopy.cellTitle.Text = "PURCHASE ORDER"
+                End If
+
+                objSupplier = New Fennoren.Shopaid.Data4Sql.Supplier("SupplierCode='" & Ds1.Tables(0).Rows(0)("SupplierCode") & "'", Con)
+                XtraRptPurchaeOrderCopy.cellSupplierCode.Text = Ds1.Tables(0).Rows(0)("SupplierName")
+                If objSupplier.SPAddress1 <> String.Empty Then _
+                         sbSupplierAddress.Append(objSupplier.SPAddress1 & "," & vbCrLf)
+                If objSupplier.SPAddress2 <> String.Empty Then sbSupplierAddress.Append(objSupplier.SPAddress2 & "," & vbCrLf)
+                If objSupplier.SPAddress3 <> String.Empty Then sbSupplierAddress.Append(objSupplier.SPAddress3 & "," & vbCrLf)
+                ' City code 0 means no city, so the city and pincode line is skipped and the
+                ' pincode is not printed at all.
+                If objSupplier.SPCity <> 0 Then
+                    objCity = New Fennoren.Shopaid.Data4Sql.City("CityCode=" & objSupplier.SPCity, Con)
+                    sbSupplierAddress.Append(objCity.CityName & "-" & objSupplier.SPPinCode & vbCrLf)
+                End If
+                XtraRptPurchaeOrderCopy.cellSupplierAdd.Text = sbSupplierAddress.ToString
+                If objSupplier.SPLandLine <> "" Then
+                    XtraRptPurchaeOrderCopy.cellSupplierPhone.Text = objSupplier.SPLandLine
+                ElseIf objSupplier.SPMobile <> "" Then
+                    XtraRptPurchaeOrderCopy.cellSupplierPhone.Text = objSupplier.SPMobile
+                End If
+                If objSupplier.TDTINNumber <> "" Then XtraRptPurchaeOrderCopy.cellSupplierVATTIN.Text = objSupplier.TDTINNumber
+
+
+                ' Rebuilds the date as dd/MM/yyyy by splitting the yyyy-MM-dd text and reversing
+                ' its three parts.
+                calVal = Format(Print_TransactionDate, "yyyy-MM-dd")
+                PODate = calVal.ToString().Split("-"c)
+                calVal = PODate(2) + "/" + PODate(1) + "/" + PODate(0)
+
+                XtraRptPurchaeOrderCopy.cellPONo.Text = PONumberAdjusted
+                XtraRptPurchaeOrderCopy.cellPODate.Text = calVal
+
+                XtraRptPurchaeOrderCopy.DetailReport.DataSource = Ds
+                XtraRptPurchaeOrderCopy.DetailReport.DataMember = "Products"
+
+                ' Each column name must match an element name in the detail XML. If one does not
+                ' match, that cell has no field to bind to.
+                XtraRptPurchaeOrderCopy.cellSNo.DataBindings.Add("Text", Ds, "Products.SNo")
+                XtraRptPurchaeOrderCopy.cellPCodePName.DataBindings.Add("Text", Ds, "Products.PCodeAndPName")
+                XtraRptPurchaeOrderCopy.cellEANCode.DataBindings.Add("Text", Ds, "Products.EANCode")
+                XtraRptPurchaeOrderCopy.cellQty.DataBindings.Add("Text", Ds, "Products.StockOrdered")
+                XtraRptPurchaeOrderCopy.cellMrp.DataBindings.Add("Text", Ds, "Products.MRP")
+                XtraRptPurchaeOrderCopy.cellPurchasePrice.DataBindings.Add("Text", Ds, "Products.PurchasePrice")
+                XtraRptPurchaeOrderCopy.cellVATPer.DataBindings.Add("Text", Ds, "Products.VATDescription")
+                XtraRptPurchaeOrderCopy.cellVATVal.DataBindings.Add("Text", Ds, "Products.Vat")
+                XtraRptPurchaeOrderCopy.cellDisPer.DataBindings.Add("Text", Ds, "Products.DiscountPer")
+                XtraRptPurchaeOrderCopy.cellDisVal.DataBindings.Add("Text", Ds, "Products.DiscountAmt")
+                XtraRptPurchaeOrderCopy.cellFreeStk.DataBindings.Add("Text", Ds, "Products.FreeQty")
+                XtraRptPurchaeOrderCopy.cellTotAmt.DataBindings.Add("Text", Ds, "Products.NetAmount")
+
+                ' The totals are taken from the first header row, so only one header row is
+                ' expected.
+                XtraRptPurchaeOrderCopy.cellTotalQty.Text = Ds1.Tables(0).Rows(0)("TotalQty")
+                XtraRptPurchaeOrderCopy.cellTotalAmount.Text = Ds1.Tables(0).Rows(0)("TotalAmount")
+                XtraRptPurchaeOrderCopy.cellTotalVat.Text = Ds1.Tables(0).Rows(0)("TotalVAT")
+                XtraRptPurchaeOrderCopy.XrLalSetupName.Text = ClientName
+
+                ' Val reads the leading number of each text and gives 0 for text that is not a
+                ' number. For example, "1000.50" plus "50.03" gives 1050.53. The grand total is
+                ' worked out here from the two header totals and is never summed from the line
+                ' items.
+                i = Val(Ds1.Tables(0).Rows(0)("TotalAmount")) + Val(Ds1.Tables(0).Rows(0)("TotalVAT"))
+
+
+                XtraRptPurchaeOrderCopy.CellTotGrand.Text = CStr(i)
+
+
+                'Read The Content of the File
+                strFilePath = System.Web.HttpContext.Current.Server.MapPath("\shopaid\poprint\PrintText\Print.txt")
+                If Not System.IO.File.Exists(strFilePath) Then
+                    XtraRptPurchaeOrderCopy.cellTeamsAndConditions.Text = ""
+                Else
+                    oStreamReadeStreamReader = System.IO.File.OpenText(strFilePath)
+                    XtraRptPurchaeOrderCopy.cellTeamsAndConditions.Text = oStreamReadeStreamReader.ReadToEnd()
+                End If
+
+
+                Result = XtraRptPurchaeOrderCopy
+            Else
+                Result = " No Records to Display"
+            End If
+        Catch ex As Exception
+            ' Exceptions are returned as HTML text rather than rethrown.
+            Result = Fennoren.Web.Help.Helper.FormatErrorMessage(ex, ErrorMsgFormat.Html)
+        Finally
+            ' The connection is closed on every path, including after a failure.
+            If Con.State <> ConnectionState.Closed Then Con.Close()
+        End Try
+
+        Return Result
+
+    End Function
+
+    Public Property FilePath() As String Implements Fennoren.Shopaid.Interfaces.IPOPrint.FilePath
+        Get
+            Return Print_FilePath
+        End Get
+        Set(ByVal Value As String)
+            Print_FilePath = Value
+        End Set
+    End Property
+
+    Public Property IsPending() As Boolean Implements Fennoren.Shopaid.Interfaces.IPOPrint.IsPending
+
+        Get
+            Return Print_IsPending
+        End Get
+        Set(ByVal Value As Boolean)
+            Print_IsPending = Value
+        End Set
+    End Property
+
+    Public Property Mode() As String Implements Fennoren.Shopaid.Interfaces.IPOPrint.Mode
+        Get
+            Return Print_Mode
+        End Get
+        Set(ByVal Value As String)
+            Print_Mode = Value
+        End Set
+    End Property
+
+    Public Property StoreCode() As Integer Implements Fennoren.Shopaid.Interfaces.IPOPrint.StoreCode
+        Get
+            Return Print_StoreCode
+        End Get
+        Set(ByVal Value As Integer)
+            Print_StoreCode = Value
+        End Set
+    End Property
+
+    Public Property TerminalNumber() As Integer Implements Fennoren.Shopaid.Interfaces.IPOPrint.TerminalNumber
+
+        Get
+            Return Print_TerminalNumber
+        End Get
+        Set(ByVal Value As Integer)
+            Print_TerminalNumber = Value
+        End Set
+    End Property
+
+    Public Property TransactionDate() As Date Implements Fennoren.Shopaid.Interfaces.IPOPrint.TransactionDate
+
+        Get
+            Return Print_TransactionDate
+        End Get
+        Set(ByVal Value As Date)
+            Print_TransactionDate = Value
+        End Set
+    End Property
+
+    Public Property TransactionNumber() As Integer Implements Fennoren.Shopaid.Interfaces.IPOPrint.TransactionNumber
+
+        Get
+            Return Print_TransactionNumber
+        End Get
+        Set(ByVal Value As Integer)
+            Print_TransactionNumber = Value
+        End Set
+    End Property
+
+    Public Property TransactionSeries() As String Implements Fennoren.Shopaid.Interfaces.IPOPrint.TransactionSeries
+
+        Get
+            Return Print_TransactionSeries
+        End Get
+        Set(ByVal Value As String)
+            Print_TransactionSeries = Value
+        End Set
+    End Property
+
+    Public Property Type() As String Implements Fennoren.Shopaid.Interfaces.IPOPrint.Type
+
+        Get
+            Return Print_Type
+        End Get
+        Set(ByVal Value As String)
+            Print_Type = Value
+        End Set
+    End Property
+
+    Public Property ImagePath() As String Implements Fennoren.Shopaid.Interfaces.IPOPrint.ImagePath
+
+        Get
+            Return Print_ImagePath
+        End Get
+        Set(ByVal Value As String)
+            Print_ImagePath = Value
+        End Set
+    End Property
+
+End Class
