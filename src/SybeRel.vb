@@ -195,7 +195,7 @@ Public Class SybeRel
 
 
                 'Read The Content of the File
-                strFilePath = System.Web.HttpContext.Current.Server.MapPath("\shopaid\poprint\PrintText\Print.txt")
+                strFilePath = System.Web.HttpContext.Current.Server.MapPath("/shopaid/poprint/PrintText/Print.txt")
                 If Not System.IO.File.Exists(strFilePath) Then
                     XtraRptPurchaeOrderCopy.cellTeamsAndConditions.Text = ""
                 Else
