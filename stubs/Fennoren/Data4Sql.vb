@@ -1,6 +1,6 @@
 ' Stand-in for the back-office's data classes (the back-office's own libraries can't be had): each
-' loads the row of its table that the caller's where-clause text matches. A column that is missing
-' or NULL reads as empty text, or as 0 for a number.
+' loads the row of its table that the caller's where-clause text matches. Where no row matches, or a
+' column is NULL, a property reads as empty text, or as 0 for a number.
 Imports System.Data.Common
 
 Namespace Fennoren.Shopaid.Data4Sql
