@@ -28,9 +28,9 @@ Public Class SybeRel
     Dim ParamTable As Hashtable
     Dim Result As Object
     ''' <summary>
-    ''' Shared by all instances, and every CreatePrint call overwrites it.
+    ''' The store's precision, set by each CreatePrint call.
     ''' </summary>
-    Public Shared Precision As String
+    Public Precision As String
 
     ''' <summary>
     ''' Returns either the filled report or a plain string: a no-records message, or an HTML error
@@ -201,6 +201,7 @@ Public Class SybeRel
                 Else
                     oStreamReadeStreamReader = System.IO.File.OpenText(strFilePath)
                     XtraRptPurchaeOrderCopy.cellTeamsAndConditions.Text = oStreamReadeStreamReader.ReadToEnd()
+                    oStreamReadeStreamReader.Close()
                 End If
 
 
@@ -212,8 +213,8 @@ Public Class SybeRel
             ' Exceptions are returned as HTML text rather than rethrown.
             Result = Fennoren.Web.Help.Helper.FormatErrorMessage(ex, ErrorMsgFormat.Html)
         Finally
-            ' The connection is closed on every path, including after a failure.
-            If Con.State <> ConnectionState.Closed Then Con.Close()
+            ' The connection is closed on every path, including after a failure; there is none where GetConnection failed.
+            If Con IsNot Nothing AndAlso Con.State <> ConnectionState.Closed Then Con.Close()
         End Try
 
         Return Result

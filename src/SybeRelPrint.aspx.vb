@@ -13,12 +13,13 @@ Public Class WebForm1
                 .StoreCode = 2
                 .IsPending = True
                 .FilePath = "D:\Projects\Web\Shared\eShopaid\eShopaidPOPrint\SybeRel\SybeRelPrint"
-                ' Called only after every property above is set. Any exception from here to the
-                ' catch is discarded, so the viewer then shows no report.
+                ' Called only after every property above is set. Where it gives text in place of the
+                ' report (no order, or the error), the page shows that text; so it does any exception.
                 Dim RptOnject As Object = .CreatePrint()
-                ReportViewer1.Report = RptOnject
+                If TypeOf RptOnject Is String Then Response.Write(RptOnject) Else ReportViewer1.Report = RptOnject
             End With
         Catch ex As Exception
+            Response.Write(Fennoren.Web.Help.Helper.FormatErrorMessage(ex, Fennoren.Web.Help.Helper.ErrorMsgFormat.Html))
         End Try
     End Sub
 

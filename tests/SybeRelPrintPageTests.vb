@@ -11,7 +11,7 @@ Public Class SybeRelPrintPageTests
     Private Shared ReadOnly TermsFile As String = Path.Combine(Root, "src/shopaid/poprint/PrintText/Print.txt")
 
     <Fact>
-    Public Sub PageShowsTheOrderWithItsTerms()
+    Public Sub PageShowsTheOrderWithItsTermsOrTheError()
         Dim Port As Integer = FreePort()
         SetAside(DatabaseFile)
         SetAside(TermsFile)
@@ -32,6 +32,15 @@ Public Class SybeRelPrintPageTests
             Assert.Equal(PrintedLines, Lines(Html))
             Assert.Equal({"1050.53"}, Cells(Html, "CellTotGrand"))
             Assert.Equal({"Deliver within 7 days."}, Cells(Html, "cellTeamsAndConditions"))
+
+            ' With the store's row gone the print fails: the page shows the error in place of a report.
+            Using Con As DbConnection = DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
+                Con.ConnectionString = "Data Source=" & DatabaseFile
+                Execute(Con, "DELETE FROM Store")
+            End Using
+            Html = New WebClient().DownloadString("http://127.0.0.1:" & Port & "/SybeRelPrint.aspx")
+            Assert.Contains("<span class=""error"">", Html)
+            Assert.Empty(Cells(Html, "HrStoreName"))
         Finally
             Site("stop", Port)
             PutBack(DatabaseFile)
