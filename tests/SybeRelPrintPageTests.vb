@@ -16,15 +16,13 @@ Public Class SybeRelPrintPageTests
         SetAside(DatabaseFile)
         SetAside(TermsFile)
         Try
-            Using Con As DbConnection = DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
-                Con.ConnectionString = "Data Source=" & DatabaseFile
-                Execute(Con, Database)
-            End Using
+            Execute(SiteDatabase(), Database)
             Directory.CreateDirectory(Path.GetDirectoryName(TermsFile))
             File.WriteAllText(TermsFile, "Deliver within 7 days.")
             Assert.Equal(0, Site("", Port))
 
-            Dim Html As String = New WebClient().DownloadString("http://127.0.0.1:" & Port & "/SybeRelPrint.aspx")
+            Dim Page As String = "http://127.0.0.1:" & Port & "/SybeRelPrint.aspx"
+            Dim Html As String = New WebClient().DownloadString(Page)
             Assert.Equal({"Sybe Mart"}, Cells(Html, "HrStoreName"))
             Assert.Equal({"Rel Traders"}, Cells(Html, "cellSupplierCode"))
             Assert.Equal({"PO34"}, Cells(Html, "cellPONo"))
@@ -34,11 +32,8 @@ Public Class SybeRelPrintPageTests
             Assert.Equal({"Deliver within 7 days."}, Cells(Html, "cellTeamsAndConditions"))
 
             ' With the store's row gone the print fails: the page shows the error in place of a report.
-            Using Con As DbConnection = DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
-                Con.ConnectionString = "Data Source=" & DatabaseFile
-                Execute(Con, "DELETE FROM Store")
-            End Using
-            Html = New WebClient().DownloadString("http://127.0.0.1:" & Port & "/SybeRelPrint.aspx")
+            Execute(SiteDatabase(), "DELETE FROM Store")
+            Html = New WebClient().DownloadString(Page)
             Assert.Contains("<span class=""error"">", Html)
             Assert.Empty(Cells(Html, "HrStoreName"))
         Finally
@@ -47,6 +42,12 @@ Public Class SybeRelPrintPageTests
             PutBack(TermsFile)
         End Try
     End Sub
+
+    ''' <summary>A connection to the site's database file; Execute opens and disposes it.</summary>
+    Private Shared Function SiteDatabase() As DbConnection
+        SiteDatabase = DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
+        SiteDatabase.ConnectionString = "Data Source=" & DatabaseFile
+    End Function
 
     Private Shared Function FreePort() As Integer
         Dim Listener As New TcpListener(IPAddress.Loopback, 0)
