@@ -50,7 +50,7 @@ Public Class SybeRel
         Dim PrintHeading As String
         Dim PODate() As String
         Dim strFilePath As String
-        Dim oStreamReadeStreamReader As System.IO.StreamReader
+        Dim oStreamReader As System.IO.StreamReader
         Dim i As Object
 
         Dim objCity As Fennoren.Shopaid.Data4Sql.City
@@ -199,9 +199,9 @@ Public Class SybeRel
                 If Not System.IO.File.Exists(strFilePath) Then
                     XtraRptPurchaeOrderCopy.cellTeamsAndConditions.Text = ""
                 Else
-                    oStreamReadeStreamReader = System.IO.File.OpenText(strFilePath)
-                    XtraRptPurchaeOrderCopy.cellTeamsAndConditions.Text = oStreamReadeStreamReader.ReadToEnd()
-                    oStreamReadeStreamReader.Close()
+                    oStreamReader = System.IO.File.OpenText(strFilePath)
+                    XtraRptPurchaeOrderCopy.cellTeamsAndConditions.Text = oStreamReader.ReadToEnd()
+                    oStreamReader.Close()
                 End If
 
 
