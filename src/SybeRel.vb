@@ -86,14 +86,14 @@ Public Class SybeRel
             ' The header helper signals no match with this exact text. Any other text is parsed as
             ' XML, so a mismatch lands in the Catch block.
             If PrintHeading <> "No Record Found" Then
-                Dim TextReader As New System.IO.StringReader(PrintHeading)
+                Dim HeaderReader As New System.IO.StringReader(PrintHeading)
                 Ds1 = New DataSet
-                Ds1.ReadXml(TextReader)
+                Ds1.ReadXml(HeaderReader)
 
 
-                Dim testreader As New System.IO.StringReader(PoText)
+                Dim DetailReader As New System.IO.StringReader(PoText)
                 Ds = New DataSet
-                Ds.ReadXml(testreader)
+                Ds.ReadXml(DetailReader)
                 ' The detail table is renamed to "Products" because the DataMember and every
                 ' binding below use that name. Renaming one means renaming all of them.
                 Ds.Tables(0).TableName = "Products"
