@@ -51,7 +51,6 @@ Public Class SybeRel
         Dim PODate() As String
         Dim strFilePath As String
         Dim oStreamReader As System.IO.StreamReader
-        Dim i As Object
 
         Dim objCity As Fennoren.Shopaid.Data4Sql.City
 
@@ -153,7 +152,7 @@ Public Class SybeRel
                 ' Rebuilds the date as dd/MM/yyyy by splitting the yyyy-MM-dd text and reversing
                 ' its three parts.
                 calVal = Format(Print_TransactionDate, "yyyy-MM-dd")
-                PODate = calVal.ToString().Split("-"c)
+                PODate = calVal.Split("-"c)
                 calVal = PODate(2) + "/" + PODate(1) + "/" + PODate(0)
 
                 XtraRptPurchaeOrderCopy.cellPONo.Text = PONumberAdjusted
@@ -188,10 +187,7 @@ Public Class SybeRel
                 ' number. For example, "1000.50" plus "50.03" gives 1050.53. The grand total is
                 ' worked out here from the two header totals and is never summed from the line
                 ' items.
-                i = Val(Ds1.Tables(0).Rows(0)("TotalAmount")) + Val(Ds1.Tables(0).Rows(0)("TotalVAT"))
-
-
-                XtraRptPurchaeOrderCopy.CellTotGrand.Text = CStr(i)
+                XtraRptPurchaeOrderCopy.CellTotGrand.Text = CStr(Val(Ds1.Tables(0).Rows(0)("TotalAmount")) + Val(Ds1.Tables(0).Rows(0)("TotalVAT")))
 
 
                 'Read The Content of the File
