@@ -1,4 +1,3 @@
-Imports System.Data.Common
 Imports Fennoren.Web.Help.Helper
 Imports System.Text
 
@@ -23,9 +22,6 @@ Public Class SybeRel
 
     Dim Print_ImagePath As String
     Dim Con As System.Data.Common.DbConnection
-    Dim Cmd As DbCommand
-    Dim ParentFolderName As String
-    Dim ParamTable As Hashtable
     Dim Result As Object
     ''' <summary>
     ''' The store's precision, set by each CreatePrint call.
@@ -37,9 +33,7 @@ Public Class SybeRel
     ''' text. The caller has to check which type it got.
     ''' </summary>
     Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IPOPrint.CreatePrint
-        Dim TableList As String = ""
         Dim ClientName As String = ""
-        Dim Amount As Double = 0.0
         Dim calVal As String
         Dim Ds As DataSet
         Dim Ds1 As DataSet
