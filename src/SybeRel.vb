@@ -39,7 +39,7 @@ Public Class SybeRel
         Dim Ds1 As DataSet
         Dim ValueTableForPOHeader As Hashtable
         Dim PoText As String
-        Dim XtraRptPurchaeOrderCopy As RPO4SybeRel
+        Dim XtraRptPurchaseOrderCopy As RPO4SybeRel
         Dim PONumberAdjusted As String
         Dim PrintHeading As String
         Dim PODate() As String
@@ -58,7 +58,7 @@ Public Class SybeRel
                 Con.Open()
             End If
 
-            XtraRptPurchaeOrderCopy = New RPO4SybeRel
+            XtraRptPurchaseOrderCopy = New RPO4SybeRel
             ValueTableForPOHeader = New Hashtable
             ' Format gives "yyyy-MM-dd" text, which converts back to a Date. So the field keeps
             ' only the date, at midnight, and both helper lookups below use that date.
@@ -99,31 +99,31 @@ Public Class SybeRel
                     ClientName = objStore.StoreBrandName
                 Else : ClientName = Fennoren.Shopaid.Data4Sql.Setup.GetClientName(Con)
                 End If
-                XtraRptPurchaeOrderCopy.HrStoreName.Text = ClientName
-                If objStore.Address1 <> "" Then XtraRptPurchaeOrderCopy.cellAdd1.Text = objStore.Address1 & "," & vbCrLf
-                If objStore.Address2 <> "" Then XtraRptPurchaeOrderCopy.cellAdd2.Text = objStore.Address2 & "," & vbCrLf
-                If objStore.Address3 <> "" Then XtraRptPurchaeOrderCopy.cellAdd3.Text = objStore.Address3
+                XtraRptPurchaseOrderCopy.HrStoreName.Text = ClientName
+                If objStore.Address1 <> "" Then XtraRptPurchaseOrderCopy.cellAdd1.Text = objStore.Address1 & "," & vbCrLf
+                If objStore.Address2 <> "" Then XtraRptPurchaseOrderCopy.cellAdd2.Text = objStore.Address2 & "," & vbCrLf
+                If objStore.Address3 <> "" Then XtraRptPurchaseOrderCopy.cellAdd3.Text = objStore.Address3
                 ' The pincode is added to cellAdd3 even when Address3 is blank. Address3 "Sector
                 ' 5" with pincode "560001" gives "Sector 5-560001.".
-                If objStore.Pincode <> String.Empty Then XtraRptPurchaeOrderCopy.cellAdd3.Text = XtraRptPurchaeOrderCopy.cellAdd3.Text & "-" & objStore.Pincode & "." & vbCrLf
+                If objStore.Pincode <> String.Empty Then XtraRptPurchaseOrderCopy.cellAdd3.Text = XtraRptPurchaseOrderCopy.cellAdd3.Text & "-" & objStore.Pincode & "." & vbCrLf
                 ' A landline is shown in preference to a mobile. With neither, the cell keeps its
                 ' designed text.
                 If objStore.LandLine <> "" Then
-                    XtraRptPurchaeOrderCopy.cellPhone.Text = "Phone No : " & objStore.LandLine & vbCrLf
+                    XtraRptPurchaseOrderCopy.cellPhone.Text = "Phone No : " & objStore.LandLine & vbCrLf
                 ElseIf objStore.Mobile <> "" Then
-                    XtraRptPurchaeOrderCopy.cellPhone.Text = "Phone No : " & objStore.Mobile & vbCrLf
+                    XtraRptPurchaseOrderCopy.cellPhone.Text = "Phone No : " & objStore.Mobile & vbCrLf
                 End If
-                If objStore.TINNumber <> "" Then XtraRptPurchaeOrderCopy.cellTin.Text = "VAT TIN : " & objStore.TINNumber & " "
+                If objStore.TINNumber <> "" Then XtraRptPurchaseOrderCopy.cellTin.Text = "VAT TIN : " & objStore.TINNumber & " "
                 ' A TransactionValidity of 1 changes only the title. The line items and totals
                 ' still print.
                 If Ds1.Tables(0).Rows(0)("TransactionValidity") = 1 Then
-                    XtraRptPurchaeOrderCopy.cellTitle.Text = "PURCHASE ORDER CANCELLED"
+                    XtraRptPurchaseOrderCopy.cellTitle.Text = "PURCHASE ORDER CANCELLED"
                 Else
-                    XtraRptPurchaeOrderCopy.cellTitle.Text = "PURCHASE ORDER"
+                    XtraRptPurchaseOrderCopy.cellTitle.Text = "PURCHASE ORDER"
                 End If
 
                 objSupplier = New Fennoren.Shopaid.Data4Sql.Supplier("SupplierCode='" & Ds1.Tables(0).Rows(0)("SupplierCode") & "'", Con)
-                XtraRptPurchaeOrderCopy.cellSupplierCode.Text = Ds1.Tables(0).Rows(0)("SupplierName")
+                XtraRptPurchaseOrderCopy.cellSupplierCode.Text = Ds1.Tables(0).Rows(0)("SupplierName")
                 If objSupplier.SPAddress1 <> String.Empty Then _
                          sbSupplierAddress.Append(objSupplier.SPAddress1 & "," & vbCrLf)
                 If objSupplier.SPAddress2 <> String.Empty Then sbSupplierAddress.Append(objSupplier.SPAddress2 & "," & vbCrLf)
@@ -134,13 +134,13 @@ Public Class SybeRel
                     objCity = New Fennoren.Shopaid.Data4Sql.City("CityCode=" & objSupplier.SPCity, Con)
                     sbSupplierAddress.Append(objCity.CityName & "-" & objSupplier.SPPinCode & vbCrLf)
                 End If
-                XtraRptPurchaeOrderCopy.cellSupplierAdd.Text = sbSupplierAddress.ToString
+                XtraRptPurchaseOrderCopy.cellSupplierAdd.Text = sbSupplierAddress.ToString
                 If objSupplier.SPLandLine <> "" Then
-                    XtraRptPurchaeOrderCopy.cellSupplierPhone.Text = objSupplier.SPLandLine
+                    XtraRptPurchaseOrderCopy.cellSupplierPhone.Text = objSupplier.SPLandLine
                 ElseIf objSupplier.SPMobile <> "" Then
-                    XtraRptPurchaeOrderCopy.cellSupplierPhone.Text = objSupplier.SPMobile
+                    XtraRptPurchaseOrderCopy.cellSupplierPhone.Text = objSupplier.SPMobile
                 End If
-                If objSupplier.TDTINNumber <> "" Then XtraRptPurchaeOrderCopy.cellSupplierVATTIN.Text = objSupplier.TDTINNumber
+                If objSupplier.TDTINNumber <> "" Then XtraRptPurchaseOrderCopy.cellSupplierVATTIN.Text = objSupplier.TDTINNumber
 
 
                 ' Rebuilds the date as dd/MM/yyyy by splitting the yyyy-MM-dd text and reversing
@@ -149,53 +149,53 @@ Public Class SybeRel
                 PODate = calVal.Split("-"c)
                 calVal = PODate(2) + "/" + PODate(1) + "/" + PODate(0)
 
-                XtraRptPurchaeOrderCopy.cellPONo.Text = PONumberAdjusted
-                XtraRptPurchaeOrderCopy.cellPODate.Text = calVal
+                XtraRptPurchaseOrderCopy.cellPONo.Text = PONumberAdjusted
+                XtraRptPurchaseOrderCopy.cellPODate.Text = calVal
 
-                XtraRptPurchaeOrderCopy.DetailReport.DataSource = Ds
-                XtraRptPurchaeOrderCopy.DetailReport.DataMember = "Products"
+                XtraRptPurchaseOrderCopy.DetailReport.DataSource = Ds
+                XtraRptPurchaseOrderCopy.DetailReport.DataMember = "Products"
 
                 ' Each column name must match an element name in the detail XML. If one does not
                 ' match, that cell has no field to bind to.
-                XtraRptPurchaeOrderCopy.cellSNo.DataBindings.Add("Text", Ds, "Products.SNo")
-                XtraRptPurchaeOrderCopy.cellPCodePName.DataBindings.Add("Text", Ds, "Products.PCodeAndPName")
-                XtraRptPurchaeOrderCopy.cellEANCode.DataBindings.Add("Text", Ds, "Products.EANCode")
-                XtraRptPurchaeOrderCopy.cellQty.DataBindings.Add("Text", Ds, "Products.StockOrdered")
-                XtraRptPurchaeOrderCopy.cellMrp.DataBindings.Add("Text", Ds, "Products.MRP")
-                XtraRptPurchaeOrderCopy.cellPurchasePrice.DataBindings.Add("Text", Ds, "Products.PurchasePrice")
-                XtraRptPurchaeOrderCopy.cellVATPer.DataBindings.Add("Text", Ds, "Products.VATDescription")
-                XtraRptPurchaeOrderCopy.cellVATVal.DataBindings.Add("Text", Ds, "Products.Vat")
-                XtraRptPurchaeOrderCopy.cellDisPer.DataBindings.Add("Text", Ds, "Products.DiscountPer")
-                XtraRptPurchaeOrderCopy.cellDisVal.DataBindings.Add("Text", Ds, "Products.DiscountAmt")
-                XtraRptPurchaeOrderCopy.cellFreeStk.DataBindings.Add("Text", Ds, "Products.FreeQty")
-                XtraRptPurchaeOrderCopy.cellTotAmt.DataBindings.Add("Text", Ds, "Products.NetAmount")
+                XtraRptPurchaseOrderCopy.cellSNo.DataBindings.Add("Text", Ds, "Products.SNo")
+                XtraRptPurchaseOrderCopy.cellPCodePName.DataBindings.Add("Text", Ds, "Products.PCodeAndPName")
+                XtraRptPurchaseOrderCopy.cellEANCode.DataBindings.Add("Text", Ds, "Products.EANCode")
+                XtraRptPurchaseOrderCopy.cellQty.DataBindings.Add("Text", Ds, "Products.StockOrdered")
+                XtraRptPurchaseOrderCopy.cellMrp.DataBindings.Add("Text", Ds, "Products.MRP")
+                XtraRptPurchaseOrderCopy.cellPurchasePrice.DataBindings.Add("Text", Ds, "Products.PurchasePrice")
+                XtraRptPurchaseOrderCopy.cellVATPer.DataBindings.Add("Text", Ds, "Products.VATDescription")
+                XtraRptPurchaseOrderCopy.cellVATVal.DataBindings.Add("Text", Ds, "Products.Vat")
+                XtraRptPurchaseOrderCopy.cellDisPer.DataBindings.Add("Text", Ds, "Products.DiscountPer")
+                XtraRptPurchaseOrderCopy.cellDisVal.DataBindings.Add("Text", Ds, "Products.DiscountAmt")
+                XtraRptPurchaseOrderCopy.cellFreeStk.DataBindings.Add("Text", Ds, "Products.FreeQty")
+                XtraRptPurchaseOrderCopy.cellTotAmt.DataBindings.Add("Text", Ds, "Products.NetAmount")
 
                 ' The totals are taken from the first header row, so only one header row is
                 ' expected.
-                XtraRptPurchaeOrderCopy.cellTotalQty.Text = Ds1.Tables(0).Rows(0)("TotalQty")
-                XtraRptPurchaeOrderCopy.cellTotalAmount.Text = Ds1.Tables(0).Rows(0)("TotalAmount")
-                XtraRptPurchaeOrderCopy.cellTotalVat.Text = Ds1.Tables(0).Rows(0)("TotalVAT")
-                XtraRptPurchaeOrderCopy.XrLalSetupName.Text = ClientName
+                XtraRptPurchaseOrderCopy.cellTotalQty.Text = Ds1.Tables(0).Rows(0)("TotalQty")
+                XtraRptPurchaseOrderCopy.cellTotalAmount.Text = Ds1.Tables(0).Rows(0)("TotalAmount")
+                XtraRptPurchaseOrderCopy.cellTotalVat.Text = Ds1.Tables(0).Rows(0)("TotalVAT")
+                XtraRptPurchaseOrderCopy.XrLalSetupName.Text = ClientName
 
                 ' Val reads the leading number of each text and gives 0 for text that is not a
                 ' number. For example, "1000.50" plus "50.03" gives 1050.53. The grand total is
                 ' worked out here from the two header totals and is never summed from the line
                 ' items.
-                XtraRptPurchaeOrderCopy.CellTotGrand.Text = CStr(Val(Ds1.Tables(0).Rows(0)("TotalAmount")) + Val(Ds1.Tables(0).Rows(0)("TotalVAT")))
+                XtraRptPurchaseOrderCopy.CellTotGrand.Text = CStr(Val(Ds1.Tables(0).Rows(0)("TotalAmount")) + Val(Ds1.Tables(0).Rows(0)("TotalVAT")))
 
 
                 'Read The Content of the File
                 strFilePath = System.Web.HttpContext.Current.Server.MapPath("/shopaid/poprint/PrintText/Print.txt")
                 If Not System.IO.File.Exists(strFilePath) Then
-                    XtraRptPurchaeOrderCopy.cellTeamsAndConditions.Text = ""
+                    XtraRptPurchaseOrderCopy.cellTeamsAndConditions.Text = ""
                 Else
                     oStreamReader = System.IO.File.OpenText(strFilePath)
-                    XtraRptPurchaeOrderCopy.cellTeamsAndConditions.Text = oStreamReader.ReadToEnd()
+                    XtraRptPurchaseOrderCopy.cellTeamsAndConditions.Text = oStreamReader.ReadToEnd()
                     oStreamReader.Close()
                 End If
 
 
-                Result = XtraRptPurchaeOrderCopy
+                Result = XtraRptPurchaseOrderCopy
             Else
                 Result = " No Records to Display"
             End If

@@ -15,8 +15,8 @@ Public Class WebForm1
                 .FilePath = "D:\Projects\Web\Shared\eShopaid\eShopaidPOPrint\SybeRel\SybeRelPrint"
                 ' Called only after every property above is set. Where it gives text in place of the
                 ' report (no order, or the error), the page shows that text; so it does any exception.
-                Dim RptOnject As Object = .CreatePrint()
-                If TypeOf RptOnject Is String Then Response.Write(RptOnject) Else ReportViewer1.Report = RptOnject
+                Dim RptObject As Object = .CreatePrint()
+                If TypeOf RptObject Is String Then Response.Write(RptObject) Else ReportViewer1.Report = RptObject
             End With
         Catch ex As Exception
             Response.Write(Fennoren.Web.Help.Helper.FormatErrorMessage(ex, Fennoren.Web.Help.Helper.ErrorMsgFormat.Html))
